@@ -49,7 +49,7 @@ Partial Public Class main
         Catch ex As Exception
             ' Failures are shown and logged at alert level, not rethrown.
             MessageBox.Show(ex.Message)
-            logger.PrintMessage(Log.Log.Logger.Level.alert, "error switching language of push value comboboxes: " & ex.Message)
+            logger.PrintMessage(Global.Log.Log.Logger.Level.alert, "error switching language of push value comboboxes: " & ex.Message)
         End Try
     End Sub
 End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Logic-Komponente des Konfigurationstools.
+''' </summary>
+Public Class APL
+
+End Class

@@ -1,0 +1,3 @@
+Public Class BetriebslogBuch
+
+End Class

@@ -1,0 +1,3 @@
+Public Class LEDEinstellung
+
+End Class

@@ -1,0 +1,3 @@
+Public Class LastProfile
+
+End Class

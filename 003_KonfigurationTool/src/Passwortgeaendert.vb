@@ -1,0 +1,3 @@
+Public Class Passwortgeaendert
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Processing
+
+End Class

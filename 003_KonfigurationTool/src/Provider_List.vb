@@ -1,0 +1,3 @@
+Public Class Provider_List
+
+End Class

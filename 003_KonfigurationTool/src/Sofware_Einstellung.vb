@@ -1,0 +1,3 @@
+Public Class Sofware_Einstellung
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Synchrontoken
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Zeitbezug
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Daten des Logs.
+''' </summary>
+Public Class LogDaten
+
+End Class

@@ -7,6 +7,16 @@ Partial Public Class main
 #End Region
 
     ''' <summary>
+    ''' Form start: creates the logger, takes the language from the user settings and labels the
+    ''' addressed profile.
+    ''' </summary>
+    Private Sub main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        logger = New Global.Log.Log.Logger(Application.StartupPath & "\KonfigurationTool.log")
+        Sprache = My.Settings.Sprache
+        ChangePushValueControlTexts(False)
+    End Sub
+
+    ''' <summary>
     ''' Relabels the eight value labels and the group caption from Sprachen.xml in the startup
     ''' folder. The file is reloaded on every call.
     ''' </summary>

@@ -9,12 +9,15 @@ Public Class MainTests
         Dim info As New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Tests.exe") & """ " & sprache)
         info.UseShellExecute = False
         info.RedirectStandardOutput = True
+        info.RedirectStandardError = True
         Using p As Process = Process.Start(info)
             Dim ausgabe = p.StandardOutput.ReadToEndAsync()
+            Dim fehler = p.StandardError.ReadToEndAsync()
             If Not p.WaitForExit(60000) Then
                 p.Kill()
                 Assert.Fail("Das Fenster hat sich nicht wieder geschlossen (Meldungsfenster?)")
             End If
+            If p.ExitCode <> 0 Then Assert.Fail("Das Programm ist mit " & p.ExitCode & " beendet: " & fehler.Result)
             Return ausgabe.Result.Split({Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
         End Using
     End Function

@@ -62,6 +62,9 @@ Public Class SmlTests
         Dim tupel As New Sml_Tupel_Entry(o, Zeit(Sml_Time.Sml_Time_Choice.SML_TIME_CHOICE.SECINDEX, 1), New Sml_Unsigned64(0), _
                                          u, s, w, u, s, w, u, s, w, o, u, s, w, u, s, w, u, s, w, o)
         Assert.StartsWith("F1 07 01 72", Hex(tupel))
+        Dim leer As New Sml_Tupel_Entry()
+        leer.ServerID = New Sml_OctetString(New Byte() {&HA})
+        Assert.StartsWith("F1 07 02 0A 01", Hex(leer))
 
         Assert.StartsWith("0F 00", Hex(New Sml_OctetString(New Byte(13) {})))
         Dim lang As Byte() = New Sml_OctetString(New Byte(14) {}).ToBin()
@@ -74,6 +77,13 @@ Public Class SmlTests
         Assert.Equal(Sml_Time.Sml_Time_Choice.SML_TIME_CHOICE.SECINDEX, New Sml_Time(New Sml_Unsigned8(1), New Sml_Unsigned32(0)).Choice)
         Assert.Equal(Sml_Time.Sml_Time_Choice.SML_TIME_CHOICE.TIMESTAMP, New Sml_Time(New Sml_Unsigned8(2), New Sml_Unsigned32(0)).Choice)
         Assert.Equal(Sml_Time.Sml_Time_Choice.SML_TIME_CHOICE.TIMESTAMP, New Sml_Time(New Sml_Unsigned8(0), New Sml_Unsigned32(0)).Choice)
+
+        ' Ohne Parameter erzeugt, dann über Choice und Value gefüllt.
+        Dim leer As New Sml_Time()
+        leer.Choice = Sml_Time.Sml_Time_Choice.SML_TIME_CHOICE.TIMESTAMP
+        leer.Value = New Sml_Unsigned32(16)
+        Assert.Equal("72 62 02 65 00 00 00 10", Hex(leer))
+        Assert.Contains("Choice: TIMESTAMP", leer.ToString())
     End Sub
 
     <Fact>

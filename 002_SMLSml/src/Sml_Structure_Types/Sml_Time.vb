@@ -67,6 +67,8 @@ Namespace Sml_Structure_Types
         '''</summary>
         Sub New()
             MyBase.New(2)
+            mChoice = New Sml_Time_Choice()
+            mList.Item(0) = mChoice
         End Sub
 
         '''<summary>

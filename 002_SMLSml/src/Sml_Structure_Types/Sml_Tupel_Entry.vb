@@ -368,10 +368,10 @@ Namespace Sml_Structure_Types
         End Sub
 
         ''' <summary>
-        ''' Implicitly calls the base parameterless constructor rather than MyBase.New(23), and
-        ''' leaves every field Nothing until its setter runs.
+        ''' Reserves the 23 slots, and leaves every field Nothing until its setter runs.
         ''' </summary>
         Public Sub New()
+            MyBase.New(23)
         End Sub
     End Class
 End Namespace

@@ -36,7 +36,7 @@ Namespace Sml_Message
             '''Ausgabe der Kennung als Sml_Unsigned32
             '''</summary>
             Public Overrides Function ToBin() As Byte()
-                Return New Sml_Unsigned32(CUInt(mChoice)).ToBin()
+                Return New Sml_Unsigned32(mChoice).ToBin()
             End Function
 
             Public Overrides Function dotNetValue() As Object

@@ -76,11 +76,10 @@ Namespace Sml_Structure_Types
             If Not ToCode Then
                 Return "(Nicht kodiert)"
             Else
-                Dim _stmp As String
                 ' Placeholder {0} is the line break between fields; {1} to {5} follow slot order 0
                 ' to 4.
-                _stmp = "Period_Entry:{0}        ObjName: {1}{0}        Unit: {2}{0}        Scaler: {3}{0}        Value: {4}{0}        ValueSignature: {5}"
-                Return String.Format(_stmp, Environment.NewLine, mObjName, mUnit, mScaler, mValue, mValueSignature)
+                Return String.Format("Period_Entry:{0}        ObjName: {1}{0}        Unit: {2}{0}        Scaler: {3}{0}        Value: {4}{0}        ValueSignature: {5}", _
+                                     Environment.NewLine, mObjName, mUnit, mScaler, mValue, mValueSignature)
             End If
         End Function
 

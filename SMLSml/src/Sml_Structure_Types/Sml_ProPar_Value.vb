@@ -114,12 +114,8 @@ Namespace Sml_Structure_Types
             '''Ausgabe des byte-array von Sml_ProPar_Value_Choice
             '''</summary>
             Public Overrides Function ToBin() As Byte()
-                Dim choiceBytes As Byte()
-
                 ' Written as one unsigned 8-bit value, e.g. SML_TUPEL_ENTRY as 3.
-                choiceBytes = New Sml_Unsigned8(CByte(mChoice)).ToBin()
-
-                Return choiceBytes
+                Return New Sml_Unsigned8(mChoice).ToBin()
             End Function
 
             Public Overrides Function dotNetValue() As Object

@@ -43,21 +43,21 @@ Namespace Sml_Structure_Types
       End Set
     End Property
 
-    Private mPeriodSignarture As Sml_Signature
+    Private mPeriodSignature As Sml_Signature
     Public Property PeriodSignature As Sml_Signature
       Get
-        Return mPeriodSignarture
+        Return mPeriodSignature
       End Get
       Set(ByVal value As Sml_Signature)
         ' A null signature becomes an empty Sml_Signature flagged ToCode = False, so slot 3 is
         ' never Nothing but is marked not to be coded.
         If Not IsNothing(value) Then
-          mPeriodSignarture = value
+          mPeriodSignature = value
         Else
-          mPeriodSignarture = New Sml_Signature
-          mPeriodSignarture.ToCode = False
+          mPeriodSignature = New Sml_Signature
+          mPeriodSignature.ToCode = False
         End If
-        mList(3) = mPeriodSignarture
+        mList(3) = mPeriodSignature
       End Set
     End Property
 #End Region

@@ -120,12 +120,8 @@ Namespace Sml_Structure_Types
             '''Ausgabe des byte-array von Sml_Time_Choice
             '''</summary>
             Public Overrides Function ToBin() As Byte()
-                Dim choiceBytes As Byte()
-
-                ' The tag goes out as one unsigned 8-bit value, e.g. TIMESTAMP as 2; CByte cannot
-                ' overflow because the enum is backed by Byte.
-                choiceBytes = New Sml_Unsigned8(CByte(mChoice)).ToBin()
-                Return choiceBytes
+                ' The tag goes out as one unsigned 8-bit value, e.g. TIMESTAMP as 2.
+                Return New Sml_Unsigned8(mChoice).ToBin()
             End Function
 
             Public Overrides Function dotNetValue() As Object
@@ -137,7 +133,7 @@ Namespace Sml_Structure_Types
             '''</summary>
             Sub New(choice As Sml_Unsigned8)
                 ' Only 1 selects SECINDEX; 2, 0 and every other byte fall back to TIMESTAMP.
-                If choice.Value = 1 Then
+                If choice.Value = SML_TIME_CHOICE.SECINDEX Then
                     mChoice = SML_TIME_CHOICE.SECINDEX
                 Else
                     mChoice = SML_TIME_CHOICE.TIMESTAMP

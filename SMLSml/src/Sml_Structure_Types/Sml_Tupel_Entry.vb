@@ -295,15 +295,13 @@ Namespace Sml_Structure_Types
             If Not ToCode Then
                 Return "(Nicht kodiert)"
             Else
-                Dim _stmp As String
                 ' {0} is the line break; each {n} for n from 1 to 23 shows the field in slot n-1.
-                _stmp = _
-                 "Tupel_Entry:{0}          ServerID: {1}{0}          SecIndex: {2}{0}          Status: {3}{0}          Unit_pA: {4}{0}          Scaler_pA: {5}{0}          Value_pA: {6}{0}          Unit_R1: {7}{0}          Scaler_R1: {8}{0}          Value_R1: {9}{0}          Unit_R4: {10}{0}          Scaler_R4: {11}{0}          Value_R4: {12}{0}          Signature_pA_R1_R4: {13}{0}          Unit_mA: {14}{0}          Scaler_mA: {15}{0}          Value_mA: {16}{0}          Unit_R2: {17}{0}          Scaler_R2: {18}{0}          Value_R2: {19}{0}          Unit_R3: {20}{0}          Scaler_R3: {21}{0}          Value_R3: {22}{0}          Signature_mA_R2_R3: {23}"
-
                 ' ServerID is printed through ValueHEX, so it must be set before ToString runs
                 ' with ToCode true; the other fields are formatted directly, and any that are
                 ' Nothing print as empty text.
-                Return String.Format(_stmp, Environment.NewLine, _
+                Return String.Format( _
+                 "Tupel_Entry:{0}          ServerID: {1}{0}          SecIndex: {2}{0}          Status: {3}{0}          Unit_pA: {4}{0}          Scaler_pA: {5}{0}          Value_pA: {6}{0}          Unit_R1: {7}{0}          Scaler_R1: {8}{0}          Value_R1: {9}{0}          Unit_R4: {10}{0}          Scaler_R4: {11}{0}          Value_R4: {12}{0}          Signature_pA_R1_R4: {13}{0}          Unit_mA: {14}{0}          Scaler_mA: {15}{0}          Value_mA: {16}{0}          Unit_R2: {17}{0}          Scaler_R2: {18}{0}          Value_R2: {19}{0}          Unit_R3: {20}{0}          Scaler_R3: {21}{0}          Value_R3: {22}{0}          Signature_mA_R2_R3: {23}", _
+                                     Environment.NewLine, _
                                      mServerID.ValueHEX, _
                                      mSecIndex, mStatus, _
                                      mUnit_pA, mScaler_pA, mValue_pA, _

@@ -34,7 +34,7 @@ Namespace Sml_Message
             End Set
         End Property
 
-        Public Property ActTimer As Sml_Time
+        Public Property ActTime As Sml_Time
             Get
                 Return mActTime
             End Get
@@ -54,7 +54,7 @@ Namespace Sml_Message
             End Set
         End Property
 
-        Public Property ParaneterTreePath As Sml_Tree_Path
+        Public Property ParameterTreePath As Sml_Tree_Path
             Get
                 Return mParameterTreePath
             End Get
@@ -135,9 +135,9 @@ Namespace Sml_Message
             ' Each setter writes only its own slot, so these assignments can run in any order.
             ' Going through the properties keeps fields and elements in step from construction on.
             Me.ServerID = serverID
-            Me.ActTimer = actTime
+            Me.ActTime = actTime
             Me.RegPeriod = regPeriod
-            Me.ParaneterTreePath = parameterTreePath
+            Me.ParameterTreePath = parameterTreePath
             Me.ValTime = valTime
             Me.Status = status
             Me.PeriodList = periodList

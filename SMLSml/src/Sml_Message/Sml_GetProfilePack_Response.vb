@@ -37,7 +37,7 @@ Namespace Sml_Message
             End Set
         End Property
 
-        Public Property ActTimer As Global.SML.Sml.Sml_Structure_Types.Sml_Time
+        Public Property ActTime As Global.SML.Sml.Sml_Structure_Types.Sml_Time
             Get
                 Return Me.mActTime
             End Get
@@ -57,7 +57,7 @@ Namespace Sml_Message
             End Set
         End Property
 
-        Public Property ParaneterTreePath As Global.SML.Sml.Sml_Structure_Types.Sml_Tree_Path
+        Public Property ParameterTreePath As Global.SML.Sml.Sml_Structure_Types.Sml_Tree_Path
             Get
                 Return Me.mParameterTreePath
             End Get
@@ -134,9 +134,9 @@ Namespace Sml_Message
             ' Assigning through the properties rather than the fields is what writes each value
             ' into its slot. Skipping one would leave that slot unset.
             Me.ServerID = serverID
-            Me.ActTimer = actTime
+            Me.ActTime = actTime
             Me.RegPeriod = regPeriod
-            Me.ParaneterTreePath = parameterTreePath
+            Me.ParameterTreePath = parameterTreePath
             Me.HeaderList = headerList
             Me.PeriodList = periodList
             Me.RawData = rawData

@@ -37,61 +37,61 @@ Namespace Sml_Message
             End Set
         End Property
 
-        Public Property ActTime As Global.SML.Sml.Sml_Structure_Types.Sml_Time
+        Public Property ActTime As Sml_Time
             Get
                 Return Me.mActTime
             End Get
-            Set(ByVal value As Global.SML.Sml.Sml_Structure_Types.Sml_Time)
+            Set(ByVal value As Sml_Time)
                 SetRef(mActTime, value)
                 Me.mSecondElement.SetElement(1, mActTime)
             End Set
         End Property
 
-        Public Property RegPeriod As Global.SML.Sml.Sml_Simple_Types.Sml_Unsigned32
+        Public Property RegPeriod As Sml_Unsigned32
             Get
                 Return Me.mRegPeriod
             End Get
-            Set(ByVal value As Global.SML.Sml.Sml_Simple_Types.Sml_Unsigned32)
+            Set(ByVal value As Sml_Unsigned32)
                 SetRef(mRegPeriod, value)
                 Me.mSecondElement.SetElement(2, mRegPeriod)
             End Set
         End Property
 
-        Public Property ParameterTreePath As Global.SML.Sml.Sml_Structure_Types.Sml_Tree_Path
+        Public Property ParameterTreePath As Sml_Tree_Path
             Get
                 Return Me.mParameterTreePath
             End Get
-            Set(ByVal value As Global.SML.Sml.Sml_Structure_Types.Sml_Tree_Path)
+            Set(ByVal value As Sml_Tree_Path)
                 SetRef(mParameterTreePath, value)
                 Me.mSecondElement.SetElement(3, mParameterTreePath)
             End Set
         End Property
 
-        Public Property HeaderList As Global.SML.Sml.Sml_Structure_Types.Sml_List_of_sml_ProfObjHeaderEntry
+        Public Property HeaderList As Sml_List_of_sml_ProfObjHeaderEntry
             Get
                 Return Me.mHeaderList
             End Get
-            Set(ByVal value As Global.SML.Sml.Sml_Structure_Types.Sml_List_of_sml_ProfObjHeaderEntry)
+            Set(ByVal value As Sml_List_of_sml_ProfObjHeaderEntry)
                 SetRef(mHeaderList, value)
                 Me.mSecondElement.SetElement(4, mHeaderList)
             End Set
         End Property
 
-        Public Property PeriodList As Global.SML.Sml.Sml_Structure_Types.Sml_List_of_sml_ProfObjPeriodEntry
+        Public Property PeriodList As Sml_List_of_sml_ProfObjPeriodEntry
             Get
                 Return Me.mPeriodList
             End Get
-            Set(ByVal value As Global.SML.Sml.Sml_Structure_Types.Sml_List_of_sml_ProfObjPeriodEntry)
+            Set(ByVal value As Sml_List_of_sml_ProfObjPeriodEntry)
                 SetRef(mPeriodList, value)
                 Me.mSecondElement.SetElement(5, mPeriodList)
             End Set
         End Property
 
-        Public Property RawData As Global.SML.Sml.Sml_Simple_Types.Sml_OctetString
+        Public Property RawData As Sml_OctetString
             Get
                 Return Me.mRawData
             End Get
-            Set(ByVal value As Global.SML.Sml.Sml_Simple_Types.Sml_OctetString)
+            Set(ByVal value As Sml_OctetString)
                 ' Nothing is replaced by an empty octet string, so after this setter runs the
                 ' field and slot 6 always hold an object.
                 If Not IsNothing(value) Then
@@ -103,11 +103,11 @@ Namespace Sml_Message
             End Set
         End Property
 
-        Public Property ProfileSignature As Global.SML.Sml.Sml_Simple_Types.Sml_Signature
+        Public Property ProfileSignature As Sml_Signature
             Get
                 Return Me.mProfileSignature
             End Get
-            Set(ByVal value As Global.SML.Sml.Sml_Simple_Types.Sml_Signature)
+            Set(ByVal value As Sml_Signature)
                 ' Same rule as RawData: a missing signature becomes an empty Sml_Signature, so
                 ' slot 7 is never left as Nothing.
                 If Not IsNothing(value) Then
@@ -121,13 +121,13 @@ Namespace Sml_Message
 #End Region
 
         Public Sub New(ByVal serverID As Sml_OctetString, _
-                       ByVal actTime As Global.SML.Sml.Sml_Structure_Types.Sml_Time, _
-                       ByVal regPeriod As Global.SML.Sml.Sml_Simple_Types.Sml_Unsigned32, _
-                       ByVal parameterTreePath As Global.SML.Sml.Sml_Structure_Types.Sml_Tree_Path, _
-                       ByVal headerList As Global.SML.Sml.Sml_Structure_Types.Sml_List_of_sml_ProfObjHeaderEntry, _
-                       ByVal periodList As Global.SML.Sml.Sml_Structure_Types.Sml_List_of_sml_ProfObjPeriodEntry, _
-                       ByVal rawData As Global.SML.Sml.Sml_Simple_Types.Sml_OctetString, _
-                       ByVal profileSignature As Global.SML.Sml.Sml_Simple_Types.Sml_Signature)
+                       ByVal actTime As Sml_Time, _
+                       ByVal regPeriod As Sml_Unsigned32, _
+                       ByVal parameterTreePath As Sml_Tree_Path, _
+                       ByVal headerList As Sml_List_of_sml_ProfObjHeaderEntry, _
+                       ByVal periodList As Sml_List_of_sml_ProfObjPeriodEntry, _
+                       ByVal rawData As Sml_OctetString, _
+                       ByVal profileSignature As Sml_Signature)
             ' The base is built with eight slots, which the setters fill at indexes 0 to 7. A new
             ' element needs both a larger count here and its own index.
             MyBase.New(Sml_Message_Body.Sml_Message_Choice.SML_MESSAGE_BODY_TYPE.GET_PROFILEPACK_RESPONSE, 8)

@@ -21,12 +21,10 @@ Public Class StringCast
             ' like "1A" (26), is read as hex. If both fail, the result is 0.
             Try
                 '64 bit
-                Dim val As Long = Long.Parse(str)
-                Return val
+                Return Long.Parse(str)
             Catch ex As Exception
                 '64 bit hex
-                Dim val As Long = Long.Parse(str, System.Globalization.NumberStyles.HexNumber)
-                Return val
+                Return Long.Parse(str, System.Globalization.NumberStyles.HexNumber)
             End Try
         Catch ex As Exception
             Return 0
@@ -36,8 +34,7 @@ Public Class StringCast
     Public Shared Function HexStringToLong(ByVal str As String) As Long
         Try
             '64 bit hex
-            Dim val As Long = Long.Parse(str, System.Globalization.NumberStyles.HexNumber)
-            Return val
+            Return Long.Parse(str, System.Globalization.NumberStyles.HexNumber)
         Catch ex As Exception
             Return 0
         End Try
